@@ -1,0 +1,27 @@
+' Module1's fields and Form1's default instance are shared, so all tests stand in this one class,
+' which xunit runs one test at a time.
+Public Class Module1Tests
+
+    Private ReadOnly form As Form1 = Global.uRAM.My.Forms.Form1
+
+    <Fact>
+    Public Sub FormfactorNamesTheCodeInTextBox7()
+        factor = 12
+        formfactor()
+        Assert.Equal("SODIMM", form.TextBox7.Text)
+        factor = 0
+        formfactor()
+        Assert.Equal("Unknown", form.TextBox7.Text)
+    End Sub
+
+    <Fact>
+    Public Sub MemorytypedetailNamesOneBitAndLeavesTwoBitsAlone()
+        ramtypedetail = 128
+        memorytypedetail()
+        Assert.Equal("SDRAM", form.TextBox5.Text)
+        ramtypedetail = 640
+        memorytypedetail()
+        Assert.Equal("SDRAM", form.TextBox5.Text)
+    End Sub
+
+End Class
