@@ -9,8 +9,8 @@ Module Module1
 
     Public ramtype As Integer
     ''' <summary>
-    ''' An Integer field starts at 0, so if ramtype2 is never set, memorytype always shows
-    ''' "Unknown", whatever ramtype holds.
+    ''' An Integer field starts at 0, so if ramtype2 is never set, memorytype names the type
+    ''' from ramtype alone.
     ''' </summary>
     Public ramtype2 As Integer
     Public ramtypedetail As Integer
@@ -83,11 +83,9 @@ Module Module1
     ''' anything above 26, leaves the box's previous text in place.
     ''' </summary>
     Public Sub memorytype()
-        ' Each branch tests both codes, so the lowest code found in either one wins. With ramtype
-        ' = 24 and ramtype2 = 0 the box shows "Unknown", not "DDR3".
-        If ramtype = 0 Or ramtype2 = 0 Then
-            Form1.TextBox4.Text = "Unknown"
-        ElseIf ramtype = 1 Or ramtype2 = 1 Then
+        ' Each branch tests both codes, so the lowest code found in either one wins. A code of 0
+        ' is tested last, so with ramtype = 24 and ramtype2 = 0 the box shows "DDR3".
+        If ramtype = 1 Or ramtype2 = 1 Then
             Form1.TextBox4.Text = "Other"
         ElseIf ramtype = 2 Or ramtype2 = 2 Then
             Form1.TextBox4.Text = "DRAM"
@@ -137,6 +135,8 @@ Module Module1
             Form1.TextBox4.Text = "FBD2"
         ElseIf ramtype = 26 Or ramtype2 = 26 Then
             Form1.TextBox4.Text = "DDR4"
+        ElseIf ramtype = 0 Or ramtype2 = 0 Then
+            Form1.TextBox4.Text = "Unknown"
         End If
     End Sub
 

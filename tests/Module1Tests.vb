@@ -24,4 +24,16 @@ Public Class Module1Tests
         Assert.Equal("SDRAM", form.TextBox5.Text)
     End Sub
 
+    <Fact>
+    Public Sub MemorytypeNamesTheTypeFromEitherCode()
+        ramtype = 24
+        ramtype2 = 0
+        memorytype()
+        Assert.Equal("DDR3", form.TextBox4.Text)
+        ramtype = 0
+        ramtype2 = 26
+        memorytype()
+        Assert.Equal("DDR4", form.TextBox4.Text)
+    End Sub
+
 End Class
