@@ -36,4 +36,15 @@ Public Class Module1Tests
         Assert.Equal("DDR4", form.TextBox4.Text)
     End Sub
 
+    <Fact>
+    Public Sub LoadShowsTheLastModuleThatWmiReports()
+        Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+        IO.File.WriteAllLines(IO.Path.Combine(folder, "Win32_PhysicalMemory.csv"),
+            {"FormFactor,MemoryType,SMBIOSMemoryType,TypeDetail", "12,0,26,128", "8,24,,512"})
+        Environment.CurrentDirectory = folder
+        form.Show()
+        Assert.Equal({"DDR3", "EDO", "DIMM"}, {form.TextBox4.Text, form.TextBox5.Text, form.TextBox7.Text})
+        form.Close()
+    End Sub
+
 End Class
