@@ -18,59 +18,59 @@ Module Module1
 
 
     ''' <summary>
-    ''' Writes the name for ramtypedetail into TextBox5. Only a single-bit value matches a branch. A
-    ''' combined value such as 128 + 512 = 640 matches none and leaves the box unchanged.
+    ''' Writes the name for ramtypedetail into TextBox5. Each branch tests one bit flag, so when
+    ''' several are set, such as 128 + 512 = 640, the lowest named one wins and the box shows "SDRAM".
     ''' </summary>
     Public Sub memorytypedetail()
-        If ramtypedetail = 1 Then
+        If ramtypedetail And 1 Then
 
             Form1.TextBox5.Text = "Futured"
 
-        ElseIf ramtypedetail = 2 Then
+        ElseIf ramtypedetail And 2 Then
 
             Form1.TextBox5.Text = "Other"
 
-        ElseIf ramtypedetail = 4 Then
+        ElseIf ramtypedetail And 4 Then
 
             Form1.TextBox5.Text = "Unknown"
 
-        ElseIf ramtypedetail = 8 Then
+        ElseIf ramtypedetail And 8 Then
 
             Form1.TextBox5.Text = "Fast-paged"
 
-        ElseIf ramtypedetail = 16 Then
+        ElseIf ramtypedetail And 16 Then
 
             Form1.TextBox5.Text = "Static column"
 
-        ElseIf ramtypedetail = 32 Then
+        ElseIf ramtypedetail And 32 Then
 
             Form1.TextBox5.Text = "Pseudo-static"
 
-        ElseIf ramtypedetail = 64 Then
+        ElseIf ramtypedetail And 64 Then
 
             Form1.TextBox5.Text = "RAMBUS"
 
-        ElseIf ramtypedetail = 128 Then
+        ElseIf ramtypedetail And 128 Then
 
             Form1.TextBox5.Text = "SDRAM"
 
-        ElseIf ramtypedetail = 256 Then
+        ElseIf ramtypedetail And 256 Then
 
             Form1.TextBox5.Text = "CMOS"
 
-        ElseIf ramtypedetail = 512 Then
+        ElseIf ramtypedetail And 512 Then
 
             Form1.TextBox5.Text = "EDO"
 
-        ElseIf ramtypedetail = 1024 Then
+        ElseIf ramtypedetail And 1024 Then
 
             Form1.TextBox5.Text = "WDRAM"
 
-        ElseIf ramtypedetail = 2048 Then
+        ElseIf ramtypedetail And 2048 Then
 
             Form1.TextBox5.Text = "CDRAM"
 
-        ElseIf ramtypedetail = 4096 Then
+        ElseIf ramtypedetail And 4096 Then
 
             Form1.TextBox5.Text = "Non-volatile"
 

@@ -15,10 +15,10 @@ Public Class Module1Tests
     End Sub
 
     <Fact>
-    Public Sub MemorytypedetailNamesOneBitAndLeavesTwoBitsAlone()
-        ramtypedetail = 128
+    Public Sub MemorytypedetailNamesTheLowestFlagSet()
+        ramtypedetail = 512
         memorytypedetail()
-        Assert.Equal("SDRAM", form.TextBox5.Text)
+        Assert.Equal("EDO", form.TextBox5.Text)
         ramtypedetail = 640
         memorytypedetail()
         Assert.Equal("SDRAM", form.TextBox5.Text)
